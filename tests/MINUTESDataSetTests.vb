@@ -20,23 +20,22 @@ Public Class MINUTESDataSetTests
 
     <Fact>
     Public Sub RecordsMinutesByValuesAndByTypedRow()
-        Dim ds As New MINUTESDataSet()
-        ds.MINUTES.AddMINUTESRow(1, "Budget", Meeting, "+447700900123", "Approved")
+        Dim ds = WithTwoMinutes()
         Dim row = ds.MINUTES.NewMINUTESRow()
-        row.sno = 2
-        row.Agenda = "Hiring"
+        row.sno = 3
+        row.Agenda = "Premises"
         row.dateOfMeeting = Meeting
         ds.MINUTES.AddMINUTESRow(row)
 
-        Assert.Equal(2, ds.MINUTES.Count)
+        Assert.Equal(3, ds.MINUTES.Count)
         Assert.Equal("Budget", ds.MINUTES(0).Agenda)
         Assert.Equal("+447700900123", ds.MINUTES(0).mobileNumber)
-        Assert.Same(row, ds.MINUTES(1))
+        Assert.Same(row, ds.MINUTES(2))
         Dim seen As New List(Of Integer)
         For Each r As MINUTESDataSet.MINUTESRow In ds.MINUTES
             seen.Add(r.sno)
         Next
-        Assert.Equal({1, 2}, seen)
+        Assert.Equal({1, 2, 3}, seen)
     End Sub
 
     <Fact>
